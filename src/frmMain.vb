@@ -9,6 +9,15 @@ Public Class frmMain
     ''' </summary>
     Dim iExam As Integer
 
+    ''' <summary>
+    ''' Testing modes that frmSetting stores under Mode in tsuser.ini; 0 means none was chosen.
+    ''' </summary>
+    Public Enum Mode
+        Certification = 1
+        Study = 2
+        Game = 3
+    End Enum
+
     Public Sub New()
         MyBase.New()
 
@@ -267,7 +276,7 @@ Public Class frmMain
 
         txtExamInfo.Text = "You are ready to take " & ReadFileInfo("Exam_Name_" & CStr(iExam), "ts.ini") _
         & " test. There are " & ReadFileInfo("Question", "tsuser.ini") & " various questions. You must answer all the questions and/or score " & _
-        ReadFileInfo("PassingScore" & CStr(iExam), "tsuser.ini") & " to pass . Each question has the same scoring point. " _
+        ReadFileInfo("PassingScore", "tsuser.ini") & " to pass . Each question has the same scoring point. " _
         & "You should choose the best answer according to the scenario and answers provided. " _
         & "There is " & iTime & " minutes for this test. During this test, you " & sBackButton & " review all the previous questions and make changes. " _
         & sShowAns & "Click Start button to begin now or click Exit button to schedule another time for this test."
@@ -385,6 +394,7 @@ Public Class frmMain
             WriteFileInfo("PassFail=False", "tsuser.ini", True)
             WriteFileInfo("Progressive=False", "tsuser.ini", True)
             WriteFileInfo("ShowAns=True", "tsuser.ini", True)
+            WriteFileInfo("Question=50", "tsuser.ini", True)
             WriteFileInfo("PassingScore=800", "tsuser.ini", True)
 
 
