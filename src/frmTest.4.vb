@@ -215,7 +215,7 @@ Partial Public Class frmTest
         Dim n, sX, sY As Integer
 
         Try
-            picName = Application.StartupPath & "\image\" & GetField("Exhibit 1")
+            picName = Application.StartupPath & "/image/" & GetField("Exhibit 1")
             pic = Image.FromFile(picName)
         Catch ex As Exception
             MessageBox.Show("Cannot open picture <" & picName & ">. " & vbNewLine & vbNewLine & "Exception: " & ex.Message)

@@ -13,7 +13,7 @@ Partial Public Class frmTest
         Dim i, j, k, l, iNumDrag, iNumDrop, iAns, iRight, iLen As Integer
 
         Try
-            sPath = Application.StartupPath & "\image\" & GetField("Exhibit 1", 0)
+            sPath = Application.StartupPath & "/image/" & GetField("Exhibit 1", 0)
             oImage = System.Drawing.Image.FromFile(sPath)
         Catch eX As Exception
             ' When the file is missing or cannot be read, the message shows the full path and no
@@ -147,7 +147,7 @@ Partial Public Class frmTest
         Dim frm As New frmSubExhibit
 
         Try
-            sPath = Application.StartupPath & "\image\" & GetField("Picture 1", 0)
+            sPath = Application.StartupPath & "/image/" & GetField("Picture 1", 0)
             oImage = System.Drawing.Image.FromFile(sPath)
         Catch eX As Exception
             MessageBox.Show("Cannot open picture <" & sPath & ">." & vbcrlf _
