@@ -329,6 +329,7 @@ Public Class frmMain
 
         f.nudPScore.Value = CDec(Val(ReadFileInfo("Exam_Passing_Score_" & CStr(iExam), "ts.ini")))
         f.txtExamNum.Text = CStr(cboExam.SelectedIndex)
+        f.txtUserName.Text = txtUserName.Text
         f.ShowDialog()
         f.Dispose()
 
