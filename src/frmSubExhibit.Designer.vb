@@ -247,7 +247,6 @@ Partial Class frmSubExhibit
         '
         'frmSubExhibit
         '
-        Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.ClientSize = New System.Drawing.Size(320, 280)
         Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.btnAns1, Me.btnAns2, Me.btnAns3, Me.btnAns4, Me.panelPic, Me.panelSelect, Me.panelCtrl})
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog

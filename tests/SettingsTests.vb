@@ -90,8 +90,9 @@ Public Class SettingsTests
             s.Show()
             s.nudNumQ.Value = 3
             s.nudPScore.Value = 600
-            Click(s.btnMaxQ)
-            Click(s.btnDefaultPScore)
+            ' Unregistered, both buttons are disabled: their Click is raised as a registered user's would be.
+            Fire(s.btnMaxQ, "OnClick", EventArgs.Empty)
+            Fire(s.btnDefaultPScore, "OnClick", EventArgs.Empty)
             Assert.Equal(10D, s.nudNumQ.Value)
             Assert.Equal(800D, s.nudPScore.Value)
         End Using

@@ -16,7 +16,13 @@ Friend Module Ui
         "PreviousButton=True", "ReviewButton=True", "PassFail=False", "Progressive=False", "ShowAns=True", "Question=10", "PassingScore=800"}
 
     Friend Sub Click(ByVal c As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+        Assert.True(c.Enabled, c.Name & " is disabled")
+        Fire(c, "OnClick", EventArgs.Empty)
+    End Sub
+
+    ''' <summary>Raises a control's event (OnClick, OnMouseUp, OnDragDrop...) as a user's action does.</summary>
+    Friend Sub Fire(ByVal c As Control, ByVal method As String, ByVal e As EventArgs)
+        c.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
     End Sub
 
     ''' <summary>Writes tsuser.ini: the Study settings, with any given "Key=value" in place of its own.</summary>
