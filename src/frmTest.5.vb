@@ -314,6 +314,7 @@ Partial Public Class frmTest
         'Result     : None
         'Action     : Show the previous question when the previous button pressed
         '
+        If GetField("Answer Type", 0) = "Select" Then ChkBoxAns()
         iPos -= 1
         ShowPosition()
         ClrPreviousAns()

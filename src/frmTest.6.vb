@@ -408,7 +408,7 @@ Partial Public Class frmTest
     Private Sub ShowCorrectSelect()
         Dim i As Integer
         Dim objLabels As System.Windows.Forms.Control = New System.Windows.Forms.Control
-        For i = 1 To Len(sUserAns(iPos))
+        For i = 1 To Len(GetField("Answer", iPos))
             For Each objLabels In panelAns.Controls
                 If InStr(objLabels.GetType().FullName, "CheckBox") > 1 Then
                     ' Checkbox TabIndex is 10 plus the answer digit, so an answer of "24"
