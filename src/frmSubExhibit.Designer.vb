@@ -185,6 +185,7 @@ Partial Class frmSubExhibit
         'panelCtrl
         '
         Me.panelCtrl.Controls.AddRange(New System.Windows.Forms.Control() {Me.btnClose, Me.lnlInstr, Me.lblType, Me.lblMx, Me.lblMy, Me.TextBox1})
+        Me.panelCtrl.BackColor = System.Drawing.SystemColors.Control
         Me.panelCtrl.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.panelCtrl.Location = New System.Drawing.Point(0, 240)
         Me.panelCtrl.Name = "panelCtrl"
