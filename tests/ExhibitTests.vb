@@ -2,19 +2,7 @@ Imports System.Linq
 Imports TestSimulator.Tests.TestWindowTests
 
 Public Class ExhibitTests
-    Implements IDisposable
-
-    Public Sub New()
-        User()
-        SaveSetting("TestSimulator", "210", "Survey", "0")
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            f.Dispose()
-        Next
-        DeleteSetting("TestSimulator", "210", "Survey")
-    End Sub
+    Inherits WindowTests
 
     Private Shared Sub ReviewAnswer(ByVal f As frmTest, ByVal question As Label)
         EndTest(f)

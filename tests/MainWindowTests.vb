@@ -2,23 +2,11 @@ Imports System.IO
 Imports System.Linq
 
 Public Class MainWindowTests
-    Implements IDisposable
+    Inherits WindowTests
 
     Public Sub New()
         User("PassingScore=700")
     End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            f.Dispose()
-        Next
-    End Sub
-
-    Private Function ShowMain() As frmMain
-        Dim f As New frmMain
-        Run(AddressOf f.Show)
-        Return f
-    End Function
 
     <Fact>
     Public Sub StartListsTheExamsTheUserAndTheVersion()

@@ -2,22 +2,10 @@ Imports System.IO
 Imports System.Linq
 
 Public Class SettingsTests
-    Implements IDisposable
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            f.Dispose()
-        Next
-    End Sub
+    Inherits WindowTests
 
     Private Shared Function Saved() As String()
         Return File.ReadAllLines(Path.Combine(Folder, "tsuser.ini"))
-    End Function
-
-    Private Shared Function ShowMain() As frmMain
-        Dim f As New frmMain
-        Run(AddressOf f.Show)
-        Return f
     End Function
 
     <Fact>

@@ -2,20 +2,7 @@ Imports System.IO
 Imports System.Linq
 
 Public Class TestWindowTests
-    Implements IDisposable
-
-    Public Sub New()
-        User()
-        ' Closing the test window asks about the survey until it is taken; only the survey test asks.
-        SaveSetting("TestSimulator", "210", "Survey", "0")
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            f.Dispose()
-        Next
-        DeleteSetting("TestSimulator", "210", "Survey")
-    End Sub
+    Inherits WindowTests
 
     ''' <summary>Opens the demo exam as frmMain.StartExam does.</summary>
     Friend Shared Function OpenTest() As frmTest
@@ -48,8 +35,7 @@ Public Class TestWindowTests
 
     <Fact>
     Public Sub StartedFromTheMainWindowShowsTheFirstQuestion()
-        Dim main As New frmMain
-        Run(AddressOf main.Show)
+        Dim main As frmMain = ShowMain()
         Run(Sub() Click(main.btnNext), Press("OK"))
         Run(Sub() Click(main.btnStartExam),
             Check(Of frmTest)(

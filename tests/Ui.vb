@@ -25,6 +25,12 @@ Friend Module Ui
         c.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
     End Sub
 
+    Friend Function ShowMain() As frmMain
+        Dim f As New frmMain
+        Run(AddressOf f.Show)
+        Return f
+    End Function
+
     ''' <summary>Writes tsuser.ini: the Study settings, with any given "Key=value" in place of its own.</summary>
     Friend Sub User(ParamArray changes() As String)
         File.WriteAllLines(Path.Combine(Folder, "tsuser.ini"),
@@ -103,3 +109,24 @@ Friend Module Ui
     End Function
 
 End Module
+
+''' <summary>
+''' Each test starts from the Study settings; closing a test window asks about the survey until it
+''' is taken, so only the survey test has it asked. Forms left open are disposed after each test.
+''' </summary>
+Public MustInherit Class WindowTests
+    Implements IDisposable
+
+    Protected Sub New()
+        User()
+        SaveSetting("TestSimulator", "210", "Survey", "0")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Dispose()
+        Next
+        DeleteSetting("TestSimulator", "210", "Survey")
+    End Sub
+
+End Class
