@@ -176,9 +176,8 @@ Partial Public Class frmTest
         Dim sAnsType As String
         sAnsType = GetField("Answer Type", pos)
         Select Case sAnsType
-            ' "DD" is not listed, so DD items return False here, unlike in Score. This function
-            ' never writes bUserAns.
-            Case "MC", "Select", "Order"
+            ' This function never writes bUserAns.
+            Case "MC", "Select", "Order", "DD"
                 If sUserAns(pos) = GetField("Answer", pos) Then ProgressiveScore = True
             Case "Hotspot"
                 If ScoreHotspotOK(pos) Then ProgressiveScore = True

@@ -137,6 +137,43 @@ Public Class ExhibitTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub GameModeGoesOnPastRightExhibitAnswers()
+        User("Mode=3", "Progressive=True", "ReviewButton=False", "PreviousButton=False")
+        Dim f As frmTest = OpenTest()
+        For Each boxes As Control() In {({f.RadioButton1}), ({f.RadioButton2}), ({f.CheckBox1, f.CheckBox3}), ({f.CheckBox1, f.CheckBox2, f.CheckBox4})}
+            For Each box As Control In boxes
+                Click(box)
+            Next
+            Click(f.btnNext)
+        Next
+        Run(Sub() Click(f.btnExhibit),
+            Sub(e)
+                Fire(DirectCast(e, frmSubExhibit).picExhibit, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 160, 120, 0))
+                Click(DirectCast(e, frmSubExhibit).btnClose)
+            End Sub)
+        Click(f.btnNext)
+        Run(Sub() Click(f.btnExhibit),
+            Sub(e)
+                Dim o As frmSubOrder = DirectCast(e, frmSubOrder)
+                For Each i As Integer In {1, 3, 0, 2}
+                    o.lstToBeSelected.SelectedIndex = i
+                    Click(o.btnAdd)
+                Next
+                Click(o.btnClose)
+            End Sub)
+        Click(f.btnNext)
+        Run(Sub() Click(f.btnExhibit),
+            Sub(e)
+                Drop(DirectCast(e, frmSubExhibit).btnAns1, "Keyboard")
+                Drop(DirectCast(e, frmSubExhibit).btnAns2, "Printer")
+                Click(DirectCast(e, frmSubExhibit).btnClose)
+            End Sub)
+        Click(f.btnNext)
+        Assert.Equal("Q.8", f.lblQNum.Text)
+        Assert.False(f.panelResult.Visible)
+    End Sub
+
     Private Shared Sub Drop(ByVal target As Button, ByVal item As String)
         Dim data As New DataObject(DataFormats.Text, item)
         Fire(target, "OnDragDrop", New DragEventArgs(data, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
