@@ -274,9 +274,9 @@ Partial Class frmMain
         '
         Me.lblProgramTitle.Anchor = System.Windows.Forms.AnchorStyles.Top
         Me.lblProgramTitle.Font = New System.Drawing.Font("Microsoft Sans Serif", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblProgramTitle.Location = New System.Drawing.Point(116, 16)
+        Me.lblProgramTitle.Location = New System.Drawing.Point(36, 16)
         Me.lblProgramTitle.Name = "lblProgramTitle"
-        Me.lblProgramTitle.Size = New System.Drawing.Size(240, 24)
+        Me.lblProgramTitle.Size = New System.Drawing.Size(400, 36)
         Me.lblProgramTitle.TabIndex = 7
         Me.lblProgramTitle.Text = "TestSimulator"
         Me.lblProgramTitle.TextAlign = System.Drawing.ContentAlignment.MiddleCenter

@@ -18,6 +18,9 @@ Public Class MainWindowTests
         Assert.Equal("Ann", f.txtUserName.Text)
         Assert.Equal("TestSimulator Demo Exam", f.lblExam.Text)
         Assert.Matches("^TestSimulator v\.\d+\.\d+\.\d+\.\d+$", f.lblProgramTitle.Text)
+        ' Mono draws no line of a label that does not fit it whole.
+        Assert.True(f.lblProgramTitle.PreferredSize.Width <= f.lblProgramTitle.Width And f.lblProgramTitle.PreferredHeight <= f.lblProgramTitle.Height)
+        Assert.True(f.lblProgramTitle.Bottom <= f.lblExam.Top)
     End Sub
 
     <Fact>
