@@ -2014,7 +2014,7 @@ Partial Public Class frmTest
         '
         Me.btnScore.BackColor = System.Drawing.Color.SteelBlue
         Me.btnScore.ForeColor = System.Drawing.Color.White
-        Me.btnScore.Location = New System.Drawing.Point(16, 20)
+        Me.btnScore.Location = New System.Drawing.Point(0, 20)
         Me.btnScore.Name = "btnScore"
         Me.btnScore.Size = New System.Drawing.Size(400, 24)
         Me.btnScore.TabIndex = 0
@@ -2023,7 +2023,7 @@ Partial Public Class frmTest
         'btnRequiredScore
         '
         Me.btnRequiredScore.BackColor = System.Drawing.Color.LightGray
-        Me.btnRequiredScore.Location = New System.Drawing.Point(16, 52)
+        Me.btnRequiredScore.Location = New System.Drawing.Point(0, 52)
         Me.btnRequiredScore.Name = "btnRequiredScore"
         Me.btnRequiredScore.Size = New System.Drawing.Size(320, 24)
         Me.btnRequiredScore.TabIndex = 1
@@ -2039,7 +2039,7 @@ Partial Public Class frmTest
         '
         'lbl0
         '
-        Me.lbl0.Location = New System.Drawing.Point(12, 96)
+        Me.lbl0.Location = New System.Drawing.Point(1, 96)
         Me.lbl0.Name = "lbl0"
         Me.lbl0.Size = New System.Drawing.Size(48, 20)
         Me.lbl0.TabIndex = 4
@@ -2047,7 +2047,7 @@ Partial Public Class frmTest
         '
         'lbl500
         '
-        Me.lbl500.Location = New System.Drawing.Point(200, 96)
+        Me.lbl500.Location = New System.Drawing.Point(189, 96)
         Me.lbl500.Name = "lbl500"
         Me.lbl500.Size = New System.Drawing.Size(48, 20)
         Me.lbl500.TabIndex = 6
@@ -2055,7 +2055,7 @@ Partial Public Class frmTest
         '
         'lbl1000
         '
-        Me.lbl1000.Location = New System.Drawing.Point(392, 96)
+        Me.lbl1000.Location = New System.Drawing.Point(386, 96)
         Me.lbl1000.Name = "lbl1000"
         Me.lbl1000.Size = New System.Drawing.Size(48, 20)
         Me.lbl1000.TabIndex = 7
@@ -2067,7 +2067,7 @@ Partial Public Class frmTest
         Me.TrackBar1.Location = New System.Drawing.Point(107, 216)
         Me.TrackBar1.Maximum = 10
         Me.TrackBar1.Name = "TrackBar1"
-        Me.TrackBar1.Size = New System.Drawing.Size(474, 45)
+        Me.TrackBar1.Size = New System.Drawing.Size(427, 45)
         Me.TrackBar1.TabIndex = 39
         Me.TrackBar1.TabStop = False
         '
@@ -2305,7 +2305,6 @@ Partial Public Class frmTest
         '
         'frmTest
         '
-        Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.ClientSize = New System.Drawing.Size(792, 566)
         Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.panelMiddle, Me.panelLower, Me.panelUpper})
         Me.Name = "frmTest"

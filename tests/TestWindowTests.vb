@@ -142,6 +142,13 @@ Public Class TestWindowTests
         Assert.Equal("Status: PASSED", f.lblResult.Text)
         Assert.Equal("Ann's Score Report", f.lblExamTitle.Text)
         Assert.Equal({"700", "280", "280"}, {f.btnScore.Text, CStr(f.btnScore.Width), CStr(f.btnRequiredScore.Width)})
+        ' One scale of 400 pixels from where the bars start: Mono draws the ruler's first tick 13
+        ' pixels inside the track bar and its last 14 from its end; each caption stands under its mark.
+        Dim zero As Integer = f.grpBars.Left + f.btnScore.Left
+        Assert.Equal({zero, zero + 400}, {f.TrackBar1.Left + 13, f.TrackBar1.Right - 14})
+        For Each mark As Label In {f.lbl0, f.lbl500, f.lbl1000}
+            Assert.InRange(f.grpBars.Left + mark.Left + mark.PreferredWidth \ 2 - zero - Val(mark.Text) * 0.4, -8, 8)
+        Next
         Assert.Equal({"1. Files and storage", "(4/4)", "100%"}, {f.lblObj1.Text, f.lblScore1.Text, f.lblPercent1.Text})
         Assert.Equal({"(2/3)", "66%", "(1/3)", "33%"}, {f.lblScore2.Text, f.lblPercent2.Text, f.lblScore3.Text, f.lblPercent3.Text})
         Assert.False(f.lblObj4.Visible)
