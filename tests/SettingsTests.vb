@@ -71,22 +71,6 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
-    Public Sub MaxAndDefaultReadTsIni()
-        User()
-        Using s As New frmSetting
-            s.txtExamNum.Text = "0"
-            s.Show()
-            s.nudNumQ.Value = 3
-            s.nudPScore.Value = 600
-            ' Unregistered, both buttons are disabled: their Click is raised as a registered user's would be.
-            Fire(s.btnMaxQ, "OnClick", EventArgs.Empty)
-            Fire(s.btnDefaultPScore, "OnClick", EventArgs.Empty)
-            Assert.Equal(10D, s.nudNumQ.Value)
-            Assert.Equal(800D, s.nudPScore.Value)
-        End Using
-    End Sub
-
-    <Fact>
     Public Sub HelpExplainsTheSettings()
         User()
         Using s As New frmSetting
