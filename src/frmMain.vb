@@ -207,7 +207,7 @@ Public Class frmMain
             mnuSExam4.Text = ReadFileInfo("Exam_Name_" & CStr(4), "ts.ini")
             mnuSExam4.Visible = True
         End If
-        If iExamNum = 5 Then
+        If iExamNum >= 5 Then
             mnuSExam5.Text = ReadFileInfo("Exam_Name_" & CStr(5), "ts.ini")
             mnuSExam5.Visible = True
         End If
@@ -302,6 +302,7 @@ Public Class frmMain
         f.btnApply.Enabled = False
 
         f.ShowDialog(Me)
+        f.Dispose()
         ' The panel is shown after the settings dialog closes, so its VisibleChanged handler reads
         ' the values that dialog saved.
         panelExamInfo.Visible = True
@@ -327,7 +328,9 @@ Public Class frmMain
 
         Dim f As New frmSetting
 
-        f.nudPScore.Value = CDec(Val(ReadFileInfo("Exam_Passing_Score_" & CStr(iExam), "ts.ini")))
+        ' An exam with no passing score in ts.ini gives 0, below the dialog's 500, and keeps its own.
+        Dim dScore As Decimal = CDec(Val(ReadFileInfo("Exam_Passing_Score_" & CStr(iExam), "ts.ini")))
+        If dScore >= f.nudPScore.Minimum Then f.nudPScore.Value = dScore
         f.txtExamNum.Text = CStr(cboExam.SelectedIndex)
         f.txtUserName.Text = txtUserName.Text
         f.ShowDialog()

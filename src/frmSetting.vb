@@ -22,7 +22,8 @@ Public Class frmSetting
         LoadUserSetting()
     End Sub
     Public Sub LoadUserSetting()
-        ' A new frmMain is created only to call its INI helpers. It is never shown here.
+        ' A new frmMain is created only to call its INI helpers. It is never shown, and is
+        ' disposed at the end.
         Dim mainForm As New frmMain
         Dim cCustom As New Custom
         Dim iMaxQ As Integer
@@ -30,31 +31,10 @@ Public Class frmSetting
         Dim Toolt As ToolTip = New ToolTip(Me.components)
         With mainForm
             If System.IO.File.Exists("tsuser.ini") = True Then
-                ' Checked takes the "True"/"False" text that SaveUserSetting writes. Those strings
-                ' convert implicitly back to Boolean.
-                Me.chkTimer.Checked = .ReadFileInfo("Timer", "tsuser.ini")
-                Me.nudTimerSecond.Value = Val(.ReadFileInfo("Second", "tsuser.ini"))
-                Me.chkPauseAllowed.Checked = .ReadFileInfo("PauseAllowed", "tsuser.ini")
-                Me.chkPreviousButton.Checked = .ReadFileInfo("PreviousButton", "tsuser.ini")
-                Me.chkReviewButton.Checked = .ReadFileInfo("ReviewButton", "tsuser.ini")
-                Me.chkPassFail.Checked = .ReadFileInfo("PassFail", "tsuser.ini")
-                Me.chkShowAns.Checked = .ReadFileInfo("ShowAns", "tsuser.ini")
-                Me.chkProgressive.Checked = .ReadFileInfo("Progressive", "tsuser.ini")
-                Me.nudPScore.Value = Val(.ReadFileInfo("PassingScore", "tsuser.ini"))
-                Me.nudNumQ.Value = Val(.ReadFileInfo("Question", "tsuser.ini"))
-                ' + binds tighter than &, so the exam number is raised by one before the key is
-                ' built. For example, exam text "2" gives Exam_Question_3. Text that is not
-                ' numeric gives 0, so the key becomes Exam_Question_1.
-                iMaxQ = Val(.ReadFileInfo("Exam_Question_" & Val(txtExamNum.Text) + 1, "ts.ini"))
-                ' Lowering Maximum below the current Value pulls Value down to the new Maximum.
-                Me.nudNumQ.Maximum = iMaxQ
-                Me.lblMaxQ.Text = "( 1 .. " & iMaxQ & " )"
-                ' A count of zero, or one above the exam's limit, falls back to the exam's full
-                ' question count.
-                If Me.nudNumQ.Value = 0 Or Me.nudNumQ.Value > iMaxQ Then Me.nudNumQ.Value = iMaxQ
-                ' The mode is read after the option boxes. Checking a mode button runs its
-                ' handler, which replaces the boxes just loaded with that mode's presets. An
-                ' unknown mode matches no Case and leaves iTestMode unchanged.
+                ' The mode is read before the option boxes. Checking a mode button runs its
+                ' handler, which sets that mode's presets; the boxes loaded below then replace
+                ' them with the saved choices. An unknown mode matches no Case and leaves
+                ' iTestMode unchanged.
                 Select Case CInt(.ReadFileInfo("Mode", "tsuser.ini"))
                     Case frmMain.Mode.Certification
                         Me.rbCertMode.Checked = True
@@ -66,6 +46,34 @@ Public Class frmSetting
                         Me.rbGameMode.Checked = True
                         Me.rbGame.Checked = True
                 End Select
+                ' Checked takes the "True"/"False" text that SaveUserSetting writes. Those strings
+                ' convert implicitly back to Boolean.
+                Me.chkTimer.Checked = .ReadFileInfo("Timer", "tsuser.ini")
+                Me.nudTimerSecond.Value = Val(.ReadFileInfo("Second", "tsuser.ini"))
+                Me.chkPauseAllowed.Checked = .ReadFileInfo("PauseAllowed", "tsuser.ini")
+                Me.chkPreviousButton.Checked = .ReadFileInfo("PreviousButton", "tsuser.ini")
+                Me.chkReviewButton.Checked = .ReadFileInfo("ReviewButton", "tsuser.ini")
+                Me.chkPassFail.Checked = .ReadFileInfo("PassFail", "tsuser.ini")
+                Me.chkShowAns.Checked = .ReadFileInfo("ShowAns", "tsuser.ini")
+                Me.chkProgressive.Checked = .ReadFileInfo("Progressive", "tsuser.ini")
+                Me.nudPScore.Value = Val(.ReadFileInfo("PassingScore", "tsuser.ini"))
+                ' A missing or non-numeric count gives 0, below the box's minimum of 1, and keeps
+                ' the default.
+                Dim dQuestion As Decimal = Val(.ReadFileInfo("Question", "tsuser.ini"))
+                If dQuestion >= Me.nudNumQ.Minimum Then Me.nudNumQ.Value = dQuestion
+                ' + binds tighter than &, so the exam number is raised by one before the key is
+                ' built. For example, exam text "2" gives Exam_Question_3. Text that is not
+                ' numeric gives 0, so the key becomes Exam_Question_1.
+                iMaxQ = Val(.ReadFileInfo("Exam_Question_" & Val(txtExamNum.Text) + 1, "ts.ini"))
+                ' A count of "unknown", as FileCheck writes it, gives 0 and keeps the box's own
+                ' maximum.
+                If iMaxQ = 0 Then iMaxQ = Me.nudNumQ.Maximum
+                ' Lowering Maximum below the current Value pulls Value down to the new Maximum.
+                Me.nudNumQ.Maximum = iMaxQ
+                Me.lblMaxQ.Text = "( 1 .. " & iMaxQ & " )"
+                ' A count of zero, or one above the exam's limit, falls back to the exam's full
+                ' question count.
+                If Me.nudNumQ.Value = 0 Or Me.nudNumQ.Value > iMaxQ Then Me.nudNumQ.Value = iMaxQ
             End If
 
             ' GetSetting reads the per-user VB program settings. The defaults apply when a value
@@ -95,6 +103,7 @@ Public Class frmSetting
                 Me.btnMaxQ.Enabled = False
             End If
         End With
+        mainForm.Dispose()
     End Sub
     ''' <summary>
     ''' The two buttons sit in different containers, so automatic radio grouping does not link them
@@ -163,6 +172,7 @@ Public Class frmSetting
             .WriteFileInfo("Question=" & Me.nudNumQ.Value, "tsuser.ini", True)
             .WriteFileInfo("PassingScore=" & Me.nudPScore.Value, "tsuser.ini", True)
         End With
+        mainForm.Dispose()
     End Sub
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         SaveUserSetting()
@@ -229,16 +239,21 @@ Public Class frmSetting
         Dim mainForm As New frmMain
         If System.IO.File.Exists("ts.ini") = True Then
             ' This uses the same key as LoadUserSetting, so the exam number is again raised by
-            ' one.
-            Me.nudNumQ.Value = Val(mainForm.ReadFileInfo("Exam_Question_" & Val(txtExamNum.Text) + 1, "ts.ini"))
+            ' one. A count of 0, such as "unknown", leaves the number as it is.
+            Dim dMaxQ As Decimal = Val(mainForm.ReadFileInfo("Exam_Question_" & Val(txtExamNum.Text) + 1, "ts.ini"))
+            If dMaxQ >= Me.nudNumQ.Minimum Then Me.nudNumQ.Value = dMaxQ
         End If
+        mainForm.Dispose()
     End Sub
     Private Sub btnDefaultPScore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDefaultPScore.Click
         Dim mainForm As New frmMain
         If System.IO.File.Exists("ts.ini") = True Then
-            ' nudPScore accepts 500 to 1000.
-            Me.nudPScore.Value = Val(mainForm.ReadFileInfo("Exam_Passing_Score_" & Val(txtExamNum.Text) + 1, "ts.ini"))
+            ' nudPScore accepts 500 to 1000. An exam with no passing score in ts.ini gives 0, which
+            ' leaves the score as it is.
+            Dim dScore As Decimal = Val(mainForm.ReadFileInfo("Exam_Passing_Score_" & Val(txtExamNum.Text) + 1, "ts.ini"))
+            If dScore >= Me.nudPScore.Minimum Then Me.nudPScore.Value = dScore
         End If
+        mainForm.Dispose()
     End Sub
     Private Sub frmSetting_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
         Me.btnClose.Focus()

@@ -37,6 +37,7 @@ Public Class MainWindowTests
                           "PassFail=False", "Progressive=False", "ShowAns=True", "Question=50", "PassingScore=800"},
                          File.ReadAllLines(Path.Combine(Folder, "tsuser.ini")))
             Assert.Equal("Exam Title 1", f.lblExam.Text)
+            Run(Sub() Click(f.btnSetting), Check(Of frmSetting)(Sub(s) Assert.Equal(10D, s.nudNumQ.Value)))
         Finally
             File.WriteAllText(ts, shipped)
         End Try

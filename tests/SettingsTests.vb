@@ -35,14 +35,15 @@ Public Class SettingsTests
 
     <Fact>
     Public Sub ModeButtonsSetTheirPresetsAndOKSaves()
-        User("Mode=3", "Progressive=False", "ReviewButton=True")
+        User("Mode=3", "Progressive=False", "ReviewButton=True", "PauseAllowed=False")
         Dim main As frmMain = ShowMain()
         Run(AddressOf main.mnuSetting.PerformClick,
             Sub(d)
                 Dim s As frmSetting = DirectCast(d, frmSetting)
                 Assert.True(s.rbGame.Checked And s.rbGameMode.Checked)
-                Assert.True(s.chkProgressive.Checked)
-                Assert.False(s.chkReviewButton.Checked Or s.chkPreviousButton.Checked Or s.chkPauseAllowed.Checked Or s.chkShowAns.Checked)
+                ' The saved choices stand over the mode's presets.
+                Assert.True(s.chkReviewButton.Checked And s.chkPreviousButton.Checked And s.chkShowAns.Checked)
+                Assert.False(s.chkProgressive.Checked Or s.chkPauseAllowed.Checked)
                 Click(s.rbCertMode)
                 Assert.True(s.rbCert.Checked)
                 Assert.False(s.rbGame.Checked Or s.rbGameMode.Checked)
@@ -52,6 +53,19 @@ Public Class SettingsTests
             End Sub)
         Assert.Contains("Mode=1", Saved())
         Assert.Contains("ShowAns=False", Saved())
+    End Sub
+
+    <Fact>
+    Public Sub AMissingPassingScoreOrQuestionCountStillOpensTheSettings()
+        User("Question=")
+        Dim ts As String = Path.Combine(Folder, "ts.ini"), shipped As String = File.ReadAllText(ts)
+        File.WriteAllText(ts, shipped.Replace("Exam_Passing_Score_1=800", ""))
+        Try
+            Dim main As frmMain = ShowMain()
+            Run(Sub() Click(main.btnSetting), Check(Of frmSetting)(Sub(s) Assert.Equal({800D, 10D}, {s.nudPScore.Value, s.nudNumQ.Value})))
+        Finally
+            File.WriteAllText(ts, shipped)
+        End Try
     End Sub
 
     <Fact>
