@@ -19,6 +19,7 @@ Partial Public Class frmTest
             .Width = Fix(0.9 * Me.Width)
             .ShowDialog()
         End With
+        f.Dispose()
     End Sub
     Private Sub ClearHighLite()
         'restore backcolor
@@ -68,7 +69,7 @@ Partial Public Class frmTest
         ' any OK click.
         SaveSetting("TestSimulator", "210", "Survey", 0)
     End Sub
-    Private Sub RadioButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton8.Click, RadioButton7.Click, RadioButton6.Click, RadioButton5.Click, RadioButton4.Click, RadioButton3.Click, RadioButton2.Click, RadioButton1.Click
+    Private Sub RadioButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton9.Click, RadioButton8.Click, RadioButton7.Click, RadioButton6.Click, RadioButton5.Click, RadioButton4.Click, RadioButton3.Click, RadioButton2.Click, RadioButton1.Click
         'put the answer to sUserAns variable according to the question user selected
         If Not bAnswerMode Then
             ' The clicked button's Tag is the stored answer; in answer mode clicks are ignored so
@@ -204,6 +205,7 @@ Partial Public Class frmTest
         ' included.
         If btnHelp.Text = "R&eport" Then
             ViewReport()
+            f.Dispose()
             Exit Sub
         End If
 

@@ -130,10 +130,10 @@ Partial Public Class frmTest
                 ' in order to avoid error
                 If iQuestion > iRecCount Then
                     MessageBox.Show("You have " & iRecCount & " questions in this test. Click OK to begin the test.", "Correction", MessageBoxButtons.OK)
-                Else
+                ElseIf iQuestion > 0 Then
                     ' The configured count is used only when it is not larger than the record
-                    ' count. Val returns 0 for a missing or non-numeric entry, and that sets the
-                    ' count to 0.
+                    ' count. Val returns 0 for a missing or non-numeric entry, and that keeps the
+                    ' record count.
                     iRecCount = iQuestion
                 End If
                 ' The true time limit will be iRecCount*Second
@@ -146,6 +146,8 @@ Partial Public Class frmTest
             ReDim bUserAns(iRecCount)
         Catch ex As Exception
             MessageBox.Show("Initial setting failed." & vbNewLine & vbNewLine & "Exception: " & ex.Message, "Setting Error")
+            Me.Dispose()
+            Exit Sub
         End Try
         ShowPosition()
     End Sub
@@ -278,6 +280,7 @@ Partial Public Class frmTest
             End If
             .Dispose()
         End With
+        pic.Dispose()
     End Sub
 
 #End Region

@@ -134,6 +134,7 @@ Partial Public Class frmTest
 
             .Dispose()
         End With
+        oImage.Dispose()
 
     End Sub
 
@@ -173,6 +174,7 @@ Partial Public Class frmTest
             'close the form when the above statement is closed / closed
             .Dispose()
         End With
+        oImage.Dispose()
 
     End Sub
 
@@ -457,15 +459,15 @@ Partial Public Class frmTest
         '
         ' Display answer
         '
-        If iMaxAns >= 4 Then
+        If iMaxAns >= 1 Then
             RadioButton1.Text = "A. " & GetField("MC Answer 1", 0)
             RadioButton2.Text = "B. " & GetField("MC Answer 2", 0)
             RadioButton3.Text = "C. " & GetField("MC Answer 3", 0)
             RadioButton4.Text = "D. " & GetField("MC Answer 4", 0)
             RadioButton1.Visible = True
-            RadioButton2.Visible = True
-            RadioButton3.Visible = True
-            RadioButton4.Visible = True
+            RadioButton2.Visible = iMaxAns >= 2
+            RadioButton3.Visible = iMaxAns >= 3
+            RadioButton4.Visible = iMaxAns >= 4
         End If
         '
         ' From Five to Nine Answer Provided
@@ -488,8 +490,8 @@ Partial Public Class frmTest
         End If
 
         If iMaxAns = 9 Then
-            RadioButton8.Text = "I. " & GetField("MC Answer 9", 0)
-            RadioButton8.Visible = True
+            RadioButton9.Text = "I. " & GetField("MC Answer 9", 0)
+            RadioButton9.Visible = True
         End If
 
         AnsWinSize("MC")
@@ -512,15 +514,15 @@ Partial Public Class frmTest
         '
         ' From One to Four Answer Provided
         '
-        If iMaxAns >= 4 Then
+        If iMaxAns >= 1 Then
             CheckBox1.Text = "A. " & GetField("MC Answer 1", 0)
             CheckBox2.Text = "B. " & GetField("MC Answer 2", 0)
             CheckBox3.Text = "C. " & GetField("MC Answer 3", 0)
             CheckBox4.Text = "D. " & GetField("MC Answer 4", 0)
             CheckBox1.Visible = True
-            CheckBox2.Visible = True
-            CheckBox3.Visible = True
-            CheckBox4.Visible = True
+            CheckBox2.Visible = iMaxAns >= 2
+            CheckBox3.Visible = iMaxAns >= 3
+            CheckBox4.Visible = iMaxAns >= 4
         End If
         '
         ' From Five to Nine Answer Provided
@@ -581,11 +583,13 @@ Partial Public Class frmTest
         '
         'Determine the top of the answer window
         Select Case Me.Width
-            ' Widths above 1150, and a width of exactly 640, match no positioning case, so
-            ' panelAns.Top keeps the value it already had.
+            ' Every width sets panelAns.Top afresh, so no earlier question's offset is kept.
             Case Is > 1280
-
+                iDistance = CInt((iLenQ + (iLnBrk * 200)) / 120 * 15)
+                panelAns.Top = rtbMainQuestion.Top + 30 + iDistance
             Case Is > 1150
+                iDistance = CInt((iLenQ + (iLnBrk * 200)) / 120 * 15)
+                panelAns.Top = rtbMainQuestion.Top + 30 + iDistance
             Case Is > 1024
                 ' Each line break is weighted as 200 characters, and every 120 characters add 15
                 ' pixels. For example, 240 characters with 2 line breaks on a 900-wide form give
@@ -599,7 +603,7 @@ Partial Public Class frmTest
             Case Is > 640
                 iDistance = CInt((iLenQ + (iLnBrk * 200)) / 100 * 15)
                 panelAns.Top = rtbMainQuestion.Top + 30 + iDistance
-            Case Is < 640
+            Case Is <= 640
                 iDistance = CInt((iLenQ + (iLnBrk * 200)) / 80 * 15)
                 panelAns.Top = rtbMainQuestion.Top + 30 + iDistance
         End Select
@@ -658,6 +662,7 @@ Partial Public Class frmTest
         RadioButton6.Visible = False
         RadioButton7.Visible = False
         RadioButton8.Visible = False
+        RadioButton9.Visible = False
         'Hide all the checkbox
         CheckBox1.Visible = False
         CheckBox2.Visible = False

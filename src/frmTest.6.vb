@@ -248,7 +248,7 @@ Partial Public Class frmTest
         End If
         Dim iH As Integer
         Dim sAnsType As String
-        Dim sReLab() As String = New String(7) {"A", "B", "C", "D", "E", "F", "G", "H"}
+        Dim sReLab() As String = New String(8) {"A", "B", "C", "D", "E", "F", "G", "H", "I"}
         Dim objLabels As System.Windows.Forms.Label
 
         ' Both loops cast each control to Label, so every control in panelReview must be a Label.
@@ -280,7 +280,7 @@ Partial Public Class frmTest
                         Case "MC", "Select"
                             For iH = 1 To Len(sUserAns(i))
                                 objLabels = iC
-                                ' Each stored character is a digit 1 to 8 that maps to a letter
+                                ' Each stored character is a digit 1 to 9 that maps to a letter
                                 ' through sReLab, so "13" lists as "AC". Any other character fails
                                 ' the index or the numeric conversion.
                                 objLabels.Text = objLabels.Text & sReLab(Mid(sUserAns(i), iH, 1) - 1)

@@ -275,6 +275,7 @@ Partial Public Class frmTest
         Me.RadioButton6 = New System.Windows.Forms.RadioButton
         Me.RadioButton7 = New System.Windows.Forms.RadioButton
         Me.RadioButton8 = New System.Windows.Forms.RadioButton
+        Me.RadioButton9 = New System.Windows.Forms.RadioButton
         Me.CheckBox1 = New System.Windows.Forms.CheckBox
         Me.CheckBox2 = New System.Windows.Forms.CheckBox
         Me.CheckBox3 = New System.Windows.Forms.CheckBox
@@ -2108,7 +2109,7 @@ Partial Public Class frmTest
         '
         'panelAns
         '
-        Me.panelAns.Controls.AddRange(New System.Windows.Forms.Control() {Me.RadioButton1, Me.RadioButton2, Me.RadioButton3, Me.RadioButton4, Me.RadioButton5, Me.RadioButton6, Me.RadioButton7, Me.RadioButton8, Me.CheckBox1, Me.CheckBox2, Me.CheckBox3, Me.CheckBox4, Me.CheckBox5, Me.CheckBox6, Me.CheckBox7, Me.CheckBox8, Me.CheckBox9})
+        Me.panelAns.Controls.AddRange(New System.Windows.Forms.Control() {Me.RadioButton1, Me.RadioButton2, Me.RadioButton3, Me.RadioButton4, Me.RadioButton5, Me.RadioButton6, Me.RadioButton7, Me.RadioButton8, Me.RadioButton9, Me.CheckBox1, Me.CheckBox2, Me.CheckBox3, Me.CheckBox4, Me.CheckBox5, Me.CheckBox6, Me.CheckBox7, Me.CheckBox8, Me.CheckBox9})
         Me.panelAns.BackColor = System.Drawing.Color.White
         Me.panelAns.Location = New System.Drawing.Point(0, 100)
         Me.panelAns.Name = "panelAns"
@@ -2186,6 +2187,15 @@ Partial Public Class frmTest
         Me.RadioButton8.TabIndex = 8
         Me.RadioButton8.Tag = "8"
         Me.RadioButton8.Visible = False
+        '
+        'RadioButton9
+        '
+        Me.RadioButton9.Location = New System.Drawing.Point(16, 248)
+        Me.RadioButton9.Name = "RadioButton9"
+        Me.RadioButton9.Size = New System.Drawing.Size(736, 24)
+        Me.RadioButton9.TabIndex = 9
+        Me.RadioButton9.Tag = "9"
+        Me.RadioButton9.Visible = False
         '
         'CheckBox1
         '

@@ -53,6 +53,46 @@ Public Class TestWindowTests
     End Sub
 
     <Fact>
+    Public Sub EachAnswerProvidedHasItsOwnBox()
+        User("Question=3")
+        Dim data As String = Path.Combine(Folder, "choices.dat")
+        File.WriteAllLines(data, {File.ReadLines(Path.Combine(Folder, "TS210DEMO.dat")).First(),
+            "1,ts21000111,Which is ninth?,MC,9,1,a,b,c,d,e,f,g,h,i,9" & New String(","c, 23),
+            "2,ts21000211,Yes or no?,MC,2,1,Yes,No,,,,,,,,1" & New String(","c, 23),
+            "3,ts21000311,Choose both.,Select,2,2,One,Two,,,,,,,,12" & New String(","c, 23)})
+        Dim f As New frmTest
+        f.lblTmp.Text = "choices.dat"
+        Try
+            Run(AddressOf f.Show)
+        Finally
+            File.Delete(data)
+        End Try
+        Assert.Equal({"H. h", "I. i"}, {f.RadioButton8.Text, f.RadioButton9.Text})
+        Assert.True(f.RadioButton9.Visible)
+        Click(f.RadioButton9)
+        Click(f.btnNext)
+        Assert.Equal({True, True, False, False}, {f.RadioButton1.Visible, f.RadioButton2.Visible, f.RadioButton3.Visible, f.RadioButton9.Visible})
+        Click(f.btnNext)
+        Assert.Equal({True, True, False}, {f.CheckBox1.Visible, f.CheckBox2.Visible, f.CheckBox3.Visible})
+        Click(f.btnReviewItem)
+        Assert.Equal("I", f.Label1.Text)
+        Run(Sub() Click(f.btnNext), Press("Yes"))
+        Click(f.btnReviewItem)
+        Assert.Equal(Color.Blue, f.lblQ1.ForeColor)
+    End Sub
+
+    <Fact>
+    Public Sub AWideWindowPlacesTheAnswersAnewForEachQuestion()
+        Dim f As frmTest = OpenTest()
+        f.Width = 1200
+        ShowQuestion(f, 2)
+        Dim top As Integer = f.panelAns.Top
+        ShowQuestion(f, 3)
+        ShowQuestion(f, 2)
+        Assert.Equal(top, f.panelAns.Top)
+    End Sub
+
+    <Fact>
     Public Sub MoreQuestionsThanTheFileHoldsAreCappedToItsCount()
         User("Question=12")
         Dim f As New frmTest
