@@ -41,7 +41,7 @@ Partial Public Class frmTest
         strPath = Application.StartupPath & "\" & lblTmp.Text
         If Not System.IO.File.Exists(strPath) Then
             MessageBox.Show(strPath & " is not found. Please make sure path is correct in file <ts.ini>.", "File Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Me.Dispose()
+            Me.Close()
             Exit Sub
         End If
 
@@ -52,7 +52,7 @@ Partial Public Class frmTest
             objConn.Open()
         Catch ex As Exception
             MessageBox.Show("Cannot open test data." & vbNewLine & vbNewLine & "Exception: " & ex.Message, "Database Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Me.Dispose()
+            Me.Close()
         End Try
     End Sub
 
@@ -106,7 +106,7 @@ Partial Public Class frmTest
         ' returns 0 on error.
         If iRecCount = 0 Then
             MessageBox.Show("Empty/error in database. Click OK to quit.", "Database Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Me.Dispose()
+            Me.Close()
             Exit Sub
         End If
         ' Takes characters 3 to 5 of the QID of the current record.
@@ -146,7 +146,7 @@ Partial Public Class frmTest
             ReDim bUserAns(iRecCount)
         Catch ex As Exception
             MessageBox.Show("Initial setting failed." & vbNewLine & vbNewLine & "Exception: " & ex.Message, "Setting Error")
-            Me.Dispose()
+            Me.Close()
             Exit Sub
         End Try
         ShowPosition()

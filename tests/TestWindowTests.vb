@@ -301,9 +301,10 @@ Public Class TestWindowTests
     Public Sub AMissingDataFileIsReported()
         Dim f As New frmTest
         f.lblTmp.Text = "missing.dat"
-        Dim seen As List(Of String) = Run(AddressOf f.Show, Press("OK"), Press("OK"))
-        Assert.Contains("missing.dat is not found", seen(0))
-        Assert.Contains("Empty/error in database", seen(1))
+        ' Opened as frmMain.StartExam opens it; the window itself is seen first, while it loads.
+        Dim seen As List(Of String) = Run(Sub() f.ShowDialog(), Sub(t) Assert.Same(f, t), Press("OK"), Press("OK"))
+        Assert.Contains("missing.dat is not found", seen(1))
+        Assert.Contains("Empty/error in database", seen(2))
     End Sub
 
 End Class
