@@ -374,7 +374,7 @@ Public Class frmMain
                     WriteFileInfo("Exam_Title_" & CStr(i) & "=Exam Title " & CStr(i), "ts.ini", True)
                     WriteFileInfo("Exam_Name_" & CStr(i) & "=Exam Name " & CStr(i), "ts.ini", True)
                     WriteFileInfo("Exam_Number_" & CStr(i) & "=Exam Number " & CStr(i), "ts.ini", True)
-                    WriteFileInfo("Exam_File_" & CStr(i) & "=" & CStr(sNewDat(i)), "ts.ini", True)
+                    WriteFileInfo("Exam_File_" & CStr(i) & "=" & sNewDat(i), "ts.ini", True)
                     WriteFileInfo("Exam_Question_" & CStr(i) & "=unknown", "ts.ini", True)
                     WriteFileInfo("Exam_Passing_Score_" & CStr(i) & "=800", "ts.ini", True)
                 Next

@@ -49,17 +49,14 @@ Public Class frmSubExhibit
     End Sub
 
     Private Sub picExhibit_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picExhibit.MouseUp
-        Dim I As Integer, J As Integer
-
         If lblType.Text = "Picture" Or lblType.Text = "DD" Or lblType.Text = "AnswerMode" Then
             Exit Sub
         End If
 
         lblMx.Text = CStr(e.X)
         lblMy.Text = CStr(e.Y)
-        I = e.X : J = e.Y
         ' Centres the marker on the click: width 10 at X 50 gives a left edge of 45.
-        picPoint.Location = New System.Drawing.Point(I - Fix(picPoint.Width / 2), J - Fix(picPoint.Height / 2))
+        picPoint.Location = New System.Drawing.Point(e.X - Fix(picPoint.Width / 2), e.Y - Fix(picPoint.Height / 2))
         picPoint.Visible = True
         Spot = True
         lblMx.Tag = "OK" : lblMy.Tag = "OK"
@@ -88,13 +85,13 @@ Public Class frmSubExhibit
     End Sub
 
     Private Sub btnAns_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles btnAns1.DragDrop, btnAns2.DragDrop, btnAns3.DragDrop, btnAns4.DragDrop
-        sender.Text = e.Data.GetData(DataFormats.Text.ToString)
+        sender.Text = e.Data.GetData(DataFormats.Text)
         DDRecord(sender)
         btnClose.Focus()
     End Sub
     Private Sub DDRecord(ByVal sender As Button)
         Dim I As Integer
-        Dim cc As Control = New Control
+        Dim cc As Control
         For Each cc In panelSelect.Controls
             ' Only controls with a TabIndex above 100 are matched as answer options.
             If cc.TabIndex > 100 Then

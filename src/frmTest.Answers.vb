@@ -202,8 +202,8 @@ Partial Public Class frmTest
 
         ' Both bounds are exclusive, so a click exactly on an edge of the rectangle does not
         ' count.
-        bXOK = IIf(iAnsX > iInCaseAnsX And iAnsX < iInCaseAnsX2, True, False)
-        bYOK = IIf(iAnsY > iInCaseAnsY And iAnsY < iInCaseAnsY2, True, False)
+        bXOK = iAnsX > iInCaseAnsX And iAnsX < iInCaseAnsX2
+        bYOK = iAnsY > iInCaseAnsY And iAnsY < iInCaseAnsY2
         If bXOK And bYOK Then ScoreHotspotOK = True
     End Function
     Private Sub btnReviewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReviewItem.Click
@@ -240,8 +240,8 @@ Partial Public Class frmTest
     End Sub
     Private Sub ListReview()
         Dim i As Integer
-        Dim iC As New System.Windows.Forms.Label
-        Dim iQNum As New System.Windows.Forms.Label
+        Dim iC As System.Windows.Forms.Label
+        Dim iQNum As System.Windows.Forms.Label
 
         If GetField("Answer Type", 0) = "Select" And Not bAnswerMode Then
             ChkBoxAns()
@@ -249,7 +249,6 @@ Partial Public Class frmTest
         Dim iH As Integer
         Dim sAnsType As String
         Dim sReLab() As String = New String(8) {"A", "B", "C", "D", "E", "F", "G", "H", "I"}
-        Dim objLabels As System.Windows.Forms.Label
 
         ' Both loops cast each control to Label, so every control in panelReview must be a Label.
         ' Question-number labels are named "lblQ…" and carry their number in Tag.
@@ -279,11 +278,10 @@ Partial Public Class frmTest
                     Select Case sAnsType
                         Case "MC", "Select"
                             For iH = 1 To Len(sUserAns(i))
-                                objLabels = iC
                                 ' Each stored character is a digit 1 to 9 that maps to a letter
                                 ' through sReLab, so "13" lists as "AC". Any other character fails
                                 ' the index or the numeric conversion.
-                                objLabels.Text = objLabels.Text & sReLab(Mid(sUserAns(i), iH, 1) - 1)
+                                iC.Text = iC.Text & sReLab(Mid(sUserAns(i), iH, 1) - 1)
                             Next
                             If bAnswerMode Then HightLiteCorrectItem(iC, i)
                         Case "Hotspot"
@@ -394,7 +392,7 @@ Partial Public Class frmTest
         btnRef.Top = panelAns.Top + panelAns.Height - btnRef.Height
     End Sub
     Private Sub ShowCorrectMC()
-        Dim objLabels As System.Windows.Forms.Control = New System.Windows.Forms.Control
+        Dim objLabels As System.Windows.Forms.Control
         For Each objLabels In panelAns.Controls
             If InStr(objLabels.GetType().FullName, "RadioButton") > 1 Then
                 ' Radio buttons are matched to the key by TabIndex here, while RecallMC matches
@@ -406,7 +404,7 @@ Partial Public Class frmTest
     End Sub
     Private Sub ShowCorrectSelect()
         Dim i As Integer
-        Dim objLabels As System.Windows.Forms.Control = New System.Windows.Forms.Control
+        Dim objLabels As System.Windows.Forms.Control
         For i = 1 To Len(GetField("Answer", iPos))
             For Each objLabels In panelAns.Controls
                 If InStr(objLabels.GetType().FullName, "CheckBox") > 1 Then

@@ -9,7 +9,7 @@ Partial Public Class frmTest
         Dim sPath As String
         Dim oImage As System.Drawing.Image
         Dim frm As New frmSubExhibit
-        Dim ctlControl As New Control
+        Dim ctlControl As Control
         Dim i, j, k, l, iNumDrag, iNumDrop, iAns, iRight, iLen As Integer
 
         Try
@@ -190,7 +190,7 @@ Partial Public Class frmTest
         '
         Dim frm As New frmSubOrder
         Dim i, x As Integer
-        Dim iAns, iLen, iCount, iIndex As Integer
+        Dim iAns, iLen, iCount As Integer
         Dim sAns, sRightAns As String
 
         With frm
@@ -359,7 +359,6 @@ Partial Public Class frmTest
         '           which is selected by the user
         '
         Dim sAnsType As String
-        Dim iNum As Integer
         '
         'Check is taking test reach the last question
 
@@ -377,8 +376,7 @@ Partial Public Class frmTest
         '
         'Get the current position
         '
-        iNum = iPos
-        lblQNum.Text = "Q." & CStr(iNum)
+        lblQNum.Text = "Q." & CStr(iPos)
         lblQNum.Visible = True
 
         lblQID.Text = GetField("QID", 0)
@@ -416,8 +414,6 @@ Partial Public Class frmTest
     End Sub
 
     Private Sub AnswerType(ByVal sType As String)
-        Dim iCount As Integer
-
         'Clear User Answer if Exist
         HideAnsWin()
         '
@@ -453,7 +449,7 @@ Partial Public Class frmTest
         'Result     : None
         'Action     : Load the MC type of answer
         '
-        Dim iMaxAns, iCtr As Integer
+        Dim iMaxAns As Integer
 
         iMaxAns = CInt(GetField("Total Answer Provided", 0))
         '
@@ -507,7 +503,7 @@ Partial Public Class frmTest
         'Result     : None
         'Action     : Load the Select type answer
         '
-        Dim iMaxAns, iCtr As Integer
+        Dim iMaxAns As Integer
 
         iMaxAns = CInt(GetField("Total Answer Provided", 0))
 
@@ -562,7 +558,7 @@ Partial Public Class frmTest
         'Action     : position the answer window while user chose the answer
         '
         Dim iLenQ, iLnBrk, iDistance As Integer
-        Dim iLines, iCtr As Integer
+        Dim iCtr As Integer
 
         '
         'Determine the length of question line

@@ -88,7 +88,7 @@ Partial Public Class frmTest
         Dim sr As StreamReader
         Dim sPath As String
         Dim s As String, sTmp As String
-        Dim c As New Label
+        Dim c As Label
         Try
             sPath = Application.StartupPath & "\" & iExamCode & ".txt"
             ' A missing file only hides the labels here; the reader constructor below then throws,
@@ -148,7 +148,7 @@ Partial Public Class frmTest
     Private Sub ShowSectionScore()
         'Show objective scores
         Dim i, j As Integer
-        Dim c As New Label
+        Dim c As Label
         Dim ia() As Integer
         Dim iObjResult() As Integer
         Dim iObjQts() As Integer
@@ -269,8 +269,7 @@ Partial Public Class frmTest
     ''' </summary>
     Private Sub lblObj_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblObj1.Click, lblObj2.Click, lblObj3.Click, lblObj4.Click, lblObj5.Click, lblObj6.Click, lblObj7.Click, lblObj9.Click, lblObj8.Click
         'Click the objective header
-        Dim tt As New Label
-        Dim c As New Label
+        Dim c As Label
         Dim iNum As Integer
         ReviewItem()
         For Each c In panelReview.Controls
