@@ -42,11 +42,11 @@ Partial Public Class frmTest
 
     End Sub
     Private Sub ClrPreviousAns()
-        Dim objLabels As Object
-        For Each objLabels In panelAns.Controls
+        Dim ctl As Object
+        For Each ctl In panelAns.Controls
             ' This is late-bound, so every control in panelAns must have a Checked property or the
             ' loop fails at run time.
-            objLabels.Checked = False
+            ctl.Checked = False
         Next
     End Sub
     Private Sub RecallAns()
@@ -63,21 +63,21 @@ Partial Public Class frmTest
 
     End Sub
     Private Sub RecallMC()
-        Dim objLabels As Object
-        For Each objLabels In panelAns.Controls
+        Dim ctl As Object
+        For Each ctl In panelAns.Controls
             ' FullName includes the namespace, so a found type name always sits past position 1.
-            If InStr(objLabels.GetType().FullName, "RadioButton") > 1 And objLabels.Tag = sUserAns(iPos) Then
-                objLabels.Checked = True
+            If InStr(ctl.GetType().FullName, "RadioButton") > 1 And ctl.Tag = sUserAns(iPos) Then
+                ctl.Checked = True
             End If
         Next
     End Sub
     Private Sub RecallSelect()
         Dim i As Integer
-        Dim objLabel As Object
+        Dim ctl As Object
         For i = 1 To Len(sUserAns(iPos))
-            For Each objLabel In panelAns.Controls
-                If InStr(objLabel.GetType().FullName, "CheckBox") > 1 And objLabel.Tag = Mid(sUserAns(iPos), i, 1) Then
-                    objLabel.Checked = True
+            For Each ctl In panelAns.Controls
+                If InStr(ctl.GetType().FullName, "CheckBox") > 1 And ctl.Tag = Mid(sUserAns(iPos), i, 1) Then
+                    ctl.Checked = True
                 End If
             Next
         Next
@@ -240,8 +240,8 @@ Partial Public Class frmTest
     End Sub
     Private Sub ListReview()
         Dim i As Integer
-        Dim iC As System.Windows.Forms.Label
-        Dim iQNum As System.Windows.Forms.Label
+        Dim lblAItem As System.Windows.Forms.Label
+        Dim lblQItem As System.Windows.Forms.Label
 
         If GetField("Answer Type", 0) = "Select" And Not bAnswerMode Then
             ChkBoxAns()
@@ -252,28 +252,28 @@ Partial Public Class frmTest
 
         ' Both loops cast each control to Label, so every control in panelReview must be a Label.
         ' Question-number labels are named "lblQ…" and carry their number in Tag.
-        For Each iQNum In panelReview.Controls
-            If InStr(1, iQNum.Name, "lblQ") > 0 And Val(iQNum.Tag) <= iRecCount Then
-                iQNum.Visible = True
-                iQNum.Enabled = True
-                If bAnswerMode Then HightLiteCorrectQItem(iQNum, Val(iQNum.Tag))
+        For Each lblQItem In panelReview.Controls
+            If InStr(1, lblQItem.Name, "lblQ") > 0 And Val(lblQItem.Tag) <= iRecCount Then
+                lblQItem.Visible = True
+                lblQItem.Enabled = True
+                If bAnswerMode Then HightLiteCorrectQItem(lblQItem, Val(lblQItem.Tag))
             End If
         Next
 
         ' Answer cells are Labels named "Label…" whose TabIndex is the question number. A TabIndex
         ' above 100 leaves a control untouched, and cells past iRecCount are hidden.
-        For Each iC In panelReview.Controls
+        For Each lblAItem In panelReview.Controls
             For i = 1 To iRecCount
-                If Val(iC.TabIndex) > 100 Then Exit For
-                If Val(iC.TabIndex) > iRecCount Then
-                    iC.Visible = False
+                If Val(lblAItem.TabIndex) > 100 Then Exit For
+                If Val(lblAItem.TabIndex) > iRecCount Then
+                    lblAItem.Visible = False
                     Exit For
                 End If
 
-                If InStr(1, iC.Name, "Label") > 0 And Val(iC.TabIndex) = i Then
-                    iC.BackColor = IIf(bMark(i), Color.Yellow, Color.White)
-                    iC.Text = ""
-                    iC.Image = Nothing
+                If InStr(1, lblAItem.Name, "Label") > 0 And Val(lblAItem.TabIndex) = i Then
+                    lblAItem.BackColor = IIf(bMark(i), Color.Yellow, Color.White)
+                    lblAItem.Text = ""
+                    lblAItem.Image = Nothing
                     sAnsType = GetField("Answer Type", i)
                     Select Case sAnsType
                         Case "MC", "Select"
@@ -281,31 +281,31 @@ Partial Public Class frmTest
                                 ' Each stored character is a digit 1 to 9 that maps to a letter
                                 ' through sReLab, so "13" lists as "AC". Any other character fails
                                 ' the index or the numeric conversion.
-                                iC.Text = iC.Text & sReLab(Mid(sUserAns(i), iH, 1) - 1)
+                                lblAItem.Text = lblAItem.Text & sReLab(Mid(sUserAns(i), iH, 1) - 1)
                             Next
-                            If bAnswerMode Then HightLiteCorrectItem(iC, i)
+                            If bAnswerMode Then HightLiteCorrectItem(lblAItem, i)
                         Case "Hotspot"
                             ' Image 0 marks an answered hotspot. In answer mode
                             ' HightLiteCorrectItem replaces it with image 1 or 2.
-                            If sUserAns(i) <> "" Then iC.Image = imglstPoint.Images.Item(0)
-                            If bAnswerMode Then HightLiteCorrectItem(iC, i)
+                            If sUserAns(i) <> "" Then lblAItem.Image = imglstPoint.Images.Item(0)
+                            If bAnswerMode Then HightLiteCorrectItem(lblAItem, i)
 
                         Case "Order", "DD"
                             If sUserAns(i) <> "" Then
                                 ' Only the length is compared, so "Completed" means the answer has
                                 ' as many characters as the key, not that it is right.
                                 If Len(sUserAns(i)) = Len(GetField("Answer", i)) Then
-                                    iC.Text = "Completed"
+                                    lblAItem.Text = "Completed"
                                 Else
-                                    iC.Text = "Incompleted"
+                                    lblAItem.Text = "Incompleted"
                                 End If
                             End If
-                            iC.Image = Nothing
-                            If bAnswerMode Then HightLiteCorrectItem(iC, i)
+                            lblAItem.Image = Nothing
+                            If bAnswerMode Then HightLiteCorrectItem(lblAItem, i)
 
                     End Select
-                    iC.Visible = True
-                    iC.Enabled = True
+                    lblAItem.Visible = True
+                    lblAItem.Enabled = True
 
                 End If
             Next
@@ -392,26 +392,26 @@ Partial Public Class frmTest
         btnRef.Top = panelAns.Top + panelAns.Height - btnRef.Height
     End Sub
     Private Sub ShowCorrectMC()
-        Dim objLabels As System.Windows.Forms.Control
-        For Each objLabels In panelAns.Controls
-            If InStr(objLabels.GetType().FullName, "RadioButton") > 1 Then
+        Dim ctl As System.Windows.Forms.Control
+        For Each ctl In panelAns.Controls
+            If InStr(ctl.GetType().FullName, "RadioButton") > 1 Then
                 ' Radio buttons are matched to the key by TabIndex here, while RecallMC matches
                 ' them by Tag.
-                If objLabels.TabIndex = GetField("Answer", iPos) Then objLabels.BackColor = Color.LightBlue
-                objLabels.Enabled = False
+                If ctl.TabIndex = GetField("Answer", iPos) Then ctl.BackColor = Color.LightBlue
+                ctl.Enabled = False
             End If
         Next
     End Sub
     Private Sub ShowCorrectSelect()
         Dim i As Integer
-        Dim objLabels As System.Windows.Forms.Control
+        Dim ctl As System.Windows.Forms.Control
         For i = 1 To Len(GetField("Answer", iPos))
-            For Each objLabels In panelAns.Controls
-                If InStr(objLabels.GetType().FullName, "CheckBox") > 1 Then
+            For Each ctl In panelAns.Controls
+                If InStr(ctl.GetType().FullName, "CheckBox") > 1 Then
                     ' Checkbox TabIndex is 10 plus the answer digit, so an answer of "24"
                     ' highlights the boxes with TabIndex 12 and 14.
-                    If objLabels.TabIndex = 10 + Val(Mid(GetField("Answer", iPos), i, 1)) Then objLabels.BackColor = Color.LightBlue
-                    objLabels.Enabled = False
+                    If ctl.TabIndex = 10 + Val(Mid(GetField("Answer", iPos), i, 1)) Then ctl.BackColor = Color.LightBlue
+                    ctl.Enabled = False
                 End If
             Next
         Next

@@ -110,7 +110,7 @@ Partial Public Class frmTest
             Exit Sub
         End If
         ' Takes characters 3 to 5 of the QID of the current record.
-        iExamCode = Mid(GetField("QID"), 3, 3)
+        sExamCode = Mid(GetField("QID"), 3, 3)
 
         Dim iQuestion As Integer
         Try

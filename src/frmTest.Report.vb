@@ -23,11 +23,11 @@ Partial Public Class frmTest
     End Sub
     Private Sub ClearHighLite()
         'restore backcolor
-        Dim t As Object
+        Dim ctl As Object
         ' Option Strict Off lets BackColor be set late-bound, so every control placed in panelAns
         ' must expose a BackColor property.
-        For Each t In Me.panelAns.Controls
-            t.BackColor = System.Drawing.Color.White
+        For Each ctl In Me.panelAns.Controls
+            ctl.BackColor = System.Drawing.Color.White
         Next
     End Sub
     Private Sub btnRef_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRef.Click
@@ -59,9 +59,9 @@ Partial Public Class frmTest
         Try
             ' The browser program and the survey address both come from pref.ini; the address is
             ' passed to the browser as its argument.
-            Dim PageName As String = f.ReadFileInfo("Browser", "pref.ini")
-            Dim Path As String = f.ReadFileInfo("SurveyAddress", "pref.ini")
-            Process.Start(PageName, Path)
+            Dim browserPath As String = f.ReadFileInfo("Browser", "pref.ini")
+            Dim surveyAddress As String = f.ReadFileInfo("SurveyAddress", "pref.ini")
+            Process.Start(browserPath, surveyAddress)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
@@ -90,7 +90,7 @@ Partial Public Class frmTest
         Dim s As String, sTmp As String
         Dim c As Label
         Try
-            sPath = Application.StartupPath & "\" & iExamCode & ".txt"
+            sPath = Application.StartupPath & "\" & sExamCode & ".txt"
             ' A missing file only hides the labels here; the reader constructor below then throws,
             ' and the catch reports the error.
             If Not File.Exists(sPath) Then
@@ -149,12 +149,12 @@ Partial Public Class frmTest
         'Show objective scores
         Dim i, j As Integer
         Dim c As Label
-        Dim ia() As Integer
+        Dim iQuestionObj() As Integer
         Dim iObjResult() As Integer
         Dim iObjQts() As Integer
         ' Index 0 is unused; questions are numbered 1 to iRecCount, so bUserAns must reach index
         ' iRecCount.
-        ReDim ia(iRecCount + 1) 'array for objectives assigned for each question
+        ReDim iQuestionObj(iRecCount + 1) 'array for objectives assigned for each question
         ReDim iObjResult(iObjSection - 1)
         ReDim iObjQts(iObjSection - 1)
         'Score the test
@@ -162,9 +162,9 @@ Partial Public Class frmTest
             ' The objective is the 9th character of the QID, so only objectives 1 to 9 are
             ' possible; e.g. the help text's "ms21000639" gives 3. A non-digit gives 0, and an
             ' objective with no heading found is not counted anywhere.
-            ia(i) = Val(Mid(Me.GetField("QID", i), 9, 1))
+            iQuestionObj(i) = Val(Mid(Me.GetField("QID", i), 9, 1))
             For j = 1 To iObjSection - 1
-                If ia(i) = j Then
+                If iQuestionObj(i) = j Then
                     iObjQts(j) = iObjQts(j) + 1
                     iObjResult(j) = IIf(bUserAns(i), iObjResult(j) + 1, iObjResult(j))
                 End If
@@ -199,8 +199,8 @@ Partial Public Class frmTest
     End Sub
 	Private Sub btnHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHelp.Click
         Dim f As New frmHelp
-        Dim strConfirm As String, sumConfirm As String, orderConfirm As String, dragdropConfirm As String, selectConfirm As String, hotspotConfirm As String, mcConfirm As String
-        Dim AnswerType As String
+        Dim markConfirm As String, qidConfirm As String, orderConfirm As String, dragdropConfirm As String, selectConfirm As String, hotspotConfirm As String, mcConfirm As String
+        Dim sAnsType As String
         ' The same button acts as Report after the test; the text test is exact, ampersand
         ' included.
         If btnHelp.Text = "R&eport" Then
@@ -209,8 +209,8 @@ Partial Public Class frmTest
             Exit Sub
         End If
 
-        strConfirm = "Mark: Select Mark checkbox in your top left corner to mark this question you will review later."
-        sumConfirm = "Question ID: Question ID is in the format similiar with 'ms21000639'. 210 is the exam code. 006 is the question number. 3 is the exam objective number. The last digit is the question version. Quesion ID is used for reference number only if you have question and want to report to author."
+        markConfirm = "Mark: Select Mark checkbox in your top left corner to mark this question you will review later."
+        qidConfirm = "Question ID: Question ID is in the format similiar with 'ms21000639'. 210 is the exam code. 006 is the question number. 3 is the exam objective number. The last digit is the question version. Quesion ID is used for reference number only if you have question and want to report to author."
         mcConfirm = "Multiple Choice Answer: You can select only one answer."
         dragdropConfirm = "Drag and Drop Answer: Drag the answer provied on your left and drop to the properly place holder. You may not have to use all the answers and you may use the same answer repeatly."
         selectConfirm = "Select Answer: You may select one to all answers priveded. The question may or may not indicate how many answers you have to answer."
@@ -227,22 +227,22 @@ Partial Public Class frmTest
             ' The answer-type hint is added only while a question is showing; an unknown answer
             ' type adds nothing, and the type match is case-sensitive.
             If Not panelReview.Visible And Not panelResult.Visible Then
-                AnswerType = GetField("Answer Type", 0)
-                If AnswerType = "MC" Then
+                sAnsType = GetField("Answer Type", 0)
+                If sAnsType = "MC" Then
                     .Text += vbCrLf & mcConfirm & vbCrLf
-                ElseIf AnswerType = "Select" Then
+                ElseIf sAnsType = "Select" Then
                     .Text += vbCrLf & selectConfirm & vbCrLf
-                ElseIf AnswerType = "Hotspot" Then
+                ElseIf sAnsType = "Hotspot" Then
                     .Text += vbCrLf & hotspotConfirm & vbCrLf
-                ElseIf AnswerType = "Order" Then
+                ElseIf sAnsType = "Order" Then
                     .Text += vbCrLf & orderConfirm & vbCrLf
-                ElseIf AnswerType = "DD" Then
+                ElseIf sAnsType = "DD" Then
                     .Text += vbCrLf & dragdropConfirm & vbCrLf
                 End If
             End If
             If panelReview.Visible Then .Text += vbCrLf & itemConfirm & vbCrLf
-            .Text += vbCrLf & strConfirm & vbCrLf
-            .Text += vbCrLf & sumConfirm & vbCrLf
+            .Text += vbCrLf & markConfirm & vbCrLf
+            .Text += vbCrLf & qidConfirm & vbCrLf
             If btnPause.Visible Then .Text += vbCrLf & pauseConfirm & vbCrLf
             .Text += vbCrLf & calcConfirm & vbCrLf
             If btnReviewItem.Visible Then .Text += vbCrLf & reviewConfirm & vbCrLf

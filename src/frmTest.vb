@@ -203,10 +203,10 @@ Partial Public Class frmTest
 
     ''' <summary>
     ''' Dim at class level makes these fields Private to the form. Each form instance keeps its own
-    ''' copy, so a second frmTest does not share this state with the first. iExamCode is typed
+    ''' copy, so a second frmTest does not share this state with the first. sExamCode is typed
     ''' String and starts as Nothing, not an empty string, until it is assigned.
     ''' </summary>
-    Dim iExamCode As String
+    Dim sExamCode As String
     Dim intTimeLimit As Integer
     ''' <summary>
     ''' Both flags start as False and change only when code sets them.
