@@ -259,15 +259,15 @@ Public Class frmMain
         ' and hiding the panel costs nothing.
         If panelExamInfo.Visible = False Then Exit Sub
 
-        Dim iTime As String
+        Dim sTime As String
         Dim sBackButton, sShowAns As String
 
         ' Test length in whole minutes is questions times seconds per question, truncated. For
         ' example, 10 questions at 90 seconds is 900 seconds, or 15 minutes. A missing or
         ' non-numeric value makes it 0, which is shown as "unknown".
-        iTime = CStr(Fix(Val(ReadFileInfo("Question", "tsuser.ini")) * Val(ReadFileInfo("Second", "tsuser.ini")) / 60))
+        sTime = CStr(Fix(Val(ReadFileInfo("Question", "tsuser.ini")) * Val(ReadFileInfo("Second", "tsuser.ini")) / 60))
 
-        iTime = CStr(IIf(iTime = "0", "unknown", iTime))
+        sTime = CStr(IIf(sTime = "0", "unknown", sTime))
 
         ' "=" binds tighter than And, so this says "can" only when both PreviousButton and
         ' ReviewButton are True.
@@ -278,7 +278,7 @@ Public Class frmMain
         & " test. There are " & ReadFileInfo("Question", "tsuser.ini") & " various questions. You must answer all the questions and/or score " & _
         ReadFileInfo("PassingScore", "tsuser.ini") & " to pass . Each question has the same scoring point. " _
         & "You should choose the best answer according to the scenario and answers provided. " _
-        & "There is " & iTime & " minutes for this test. During this test, you " & sBackButton & " review all the previous questions and make changes. " _
+        & "There is " & sTime & " minutes for this test. During this test, you " & sBackButton & " review all the previous questions and make changes. " _
         & sShowAns & "Click Start button to begin now or click Exit button to schedule another time for this test."
 
         lblExamInfoTitle.Text = ReadFileInfo("Exam_Title_" & CStr(iExam), "ts.ini")

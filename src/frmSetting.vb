@@ -188,46 +188,46 @@ Public Class frmSetting
         If Me.chkReviewButton.Checked = True Then Me.chkProgressive.Checked = False
     End Sub
     Private Sub btnHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHelp.Click
-        Dim frmHelp As New frmHelp
-        Dim sInfo As String
-        sInfo = "Question: Minimun number of question is 1. Maximun default number of question is 50, which may depended on the exam provided. Maximun number of question in demo mode is 10 only."
-        Dim sInfo1 As String
-        sInfo1 = "Passing Score: The default passing score is 800, which may be different depended on the exam. It is no effect if you select game mode for your test."
+        Dim f As New frmHelp
+        Dim sInfoQuestion As String
+        sInfoQuestion = "Question: Minimun number of question is 1. Maximun default number of question is 50, which may depended on the exam provided. Maximun number of question in demo mode is 10 only."
+        Dim sInfoPassingScore As String
+        sInfoPassingScore = "Passing Score: The default passing score is 800, which may be different depended on the exam. It is no effect if you select game mode for your test."
         Dim sInfoTestingMode As String
         sInfoTestingMode = "Testing Mode: You have three modes to begin the test. Certification mode gives you the real exam enivornment. You cannot pause and review the test after scored. Study mode gives you flexibility during the test. You can pause and review all the answers after scored. Game mode allows you to answer questions correctly. You could not pause, preview questions you haven't answered and review answers during the test."
         Dim sInfoLimit As String
         sInfoLimit = "Timer: Time limit setting allows you to configure time allowed for each question rather than the test. The recommended time limit is 90 seconds."
-        Dim sInfo2 As String
-        sInfo2 = "Pause: You can choose to pause during the test if you are not in a quiet room."
-        Dim sInfo3 As String
-        sInfo3 = "Previous button: It gives you the option to simulate adaptive exam, you may not go back and change answers. It gives you the option to   You should also trun on Show Review button with this option to accomplish the purpose of preventing user from changing answers."
-        Dim sInfo4 As String
-        sInfo4 = "Review button: You have a chance to review answser anytime during the test."
-        Dim sInfo5 As String
-        sInfo5 = "Passed or Failed only: You can simulate new real exam style, which does not show score after the test. In this case, you should study based on whether you meet the requirement rather than based on your score."
-        Dim sInfo6 As String
-        sInfo6 = "Progress Score: In game mode, you could not miss any single question. Once you answer incorrectly, the test will be ended. You can use this mode to study for the question rather than memorizing the questions and answers."
-        Dim sInfo7 As String
-        sInfo7 = "Show answers after the test: You could review answers after the test. However, in this case, you have chance to memorize the answers rather study for the questions."
-        With frmHelp.rtbHelp
-            .Text = sInfo & vbCrLf
-            .Text &= vbCrLf & sInfo1 & vbCrLf
+        Dim sInfoPause As String
+        sInfoPause = "Pause: You can choose to pause during the test if you are not in a quiet room."
+        Dim sInfoPrevious As String
+        sInfoPrevious = "Previous button: It gives you the option to simulate adaptive exam, you may not go back and change answers. It gives you the option to   You should also trun on Show Review button with this option to accomplish the purpose of preventing user from changing answers."
+        Dim sInfoReview As String
+        sInfoReview = "Review button: You have a chance to review answser anytime during the test."
+        Dim sInfoPassFail As String
+        sInfoPassFail = "Passed or Failed only: You can simulate new real exam style, which does not show score after the test. In this case, you should study based on whether you meet the requirement rather than based on your score."
+        Dim sInfoProgressive As String
+        sInfoProgressive = "Progress Score: In game mode, you could not miss any single question. Once you answer incorrectly, the test will be ended. You can use this mode to study for the question rather than memorizing the questions and answers."
+        Dim sInfoShowAns As String
+        sInfoShowAns = "Show answers after the test: You could review answers after the test. However, in this case, you have chance to memorize the answers rather study for the questions."
+        With f.rtbHelp
+            .Text = sInfoQuestion & vbCrLf
+            .Text &= vbCrLf & sInfoPassingScore & vbCrLf
             .Text &= vbCrLf & sInfoTestingMode & vbCrLf
             .Text &= vbCrLf & sInfoLimit & vbCrLf
-            .Text &= vbCrLf & sInfo2 & vbCrLf
-            .Text &= vbCrLf & sInfo3 & vbCrLf
-            .Text &= vbCrLf & sInfo4 & vbCrLf
-            .Text &= vbCrLf & sInfo5 & vbCrLf
-            .Text &= vbCrLf & sInfo6 & vbCrLf
-            .Text &= vbCrLf & sInfo7 & vbCrLf
+            .Text &= vbCrLf & sInfoPause & vbCrLf
+            .Text &= vbCrLf & sInfoPrevious & vbCrLf
+            .Text &= vbCrLf & sInfoReview & vbCrLf
+            .Text &= vbCrLf & sInfoPassFail & vbCrLf
+            .Text &= vbCrLf & sInfoProgressive & vbCrLf
+            .Text &= vbCrLf & sInfoShowAns & vbCrLf
         End With
         ' This places the help form so that it straddles the right edge of this form. For example,
         ' Left 100, Width 390 and a help width of 300 give 100 + 390 - 150 = 340. The division
         ' yields a Double, which is converted to Integer on assignment.
-        frmHelp.Left = Me.Left + Me.Width - frmHelp.Width / 2
-        frmHelp.Top = Me.Top
-        frmHelp.ShowDialog(Me)
-        frmHelp.Dispose()
+        f.Left = Me.Left + Me.Width - f.Width / 2
+        f.Top = Me.Top
+        f.ShowDialog(Me)
+        f.Dispose()
     End Sub
     Private Sub chkPreviousButton_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkPreviousButton.CheckedChanged
         Me.chkReviewButton.Checked = Me.chkPreviousButton.Checked
