@@ -4,7 +4,6 @@ Imports System.Data.OleDb
 Imports System.IO
 Partial Public Class frmTest
 	Inherits System.Windows.Forms.Form
-    'variables
 
     ''' <summary>
     ''' Shows the current record's explanation (GetField row 0) in a modal window placed at 70% of

@@ -245,7 +245,6 @@ Partial Public Class frmTest
     ''' </summary>
     Dim PassFail As Boolean
 
-    '변수추가
     Dim bProgressiveScore As Boolean
 
     ''' <summary>
